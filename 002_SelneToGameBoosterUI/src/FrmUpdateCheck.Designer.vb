@@ -1,0 +1,24 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmUpdateCheck
+    Inherits SelneTo.FlatUI.FlatAlert
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents PicUpdate As Windows.Forms.PictureBox
+    Friend WithEvents LblTitle As System.Windows.Forms.Label
+    Friend WithEvents BtnAction As SelneTo.FlatUI.Controls.FlatButton
+    Friend WithEvents BwCheckForUpdates As System.ComponentModel.BackgroundWorker
+End Class

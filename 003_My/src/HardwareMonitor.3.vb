@@ -1,0 +1,3 @@
+Partial Class HardwareMonitor
+
+End Class

@@ -1,0 +1,3 @@
+Partial Class OptimizeAlert
+
+End Class

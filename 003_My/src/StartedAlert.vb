@@ -1,0 +1,3 @@
+Partial Class StartedAlert
+
+End Class

@@ -1,0 +1,3 @@
+Partial Class MainForm2
+
+End Class
