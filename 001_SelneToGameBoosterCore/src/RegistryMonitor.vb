@@ -53,9 +53,27 @@ Partial Public Class RegistryMonitor
     Public Sub New(ByVal registryKey As String)
         keyToMonitor = registryKey
     End Sub
+
+    ''' <summary>
+    ''' Stops the watcher thread, if one runs, and frees the wait event. Only the first call acts.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If disposed Then Return
+        disposed = True
+        evt.Set()
+        If monitorThread IsNot Nothing Then monitorThread.Join()
+        monitorThread = Nothing
+        evt.Close()
+    End Sub
 #End Region
 
 #Region "Public Properties"
+    Public ReadOnly Property IsMonitoring As Boolean
+        Get
+            Return monitorThread IsNot Nothing
+        End Get
+    End Property
+
     Public Property RegChangeNotifyFilter() As RegistryChangeFilters
         Get
             Return infilter

@@ -6,7 +6,7 @@ Option Explicit On
 '''</summary>
 <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "17.0.0.0"),  _
  Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-Friend Class Resources
+Partial Friend Class Resources
     
     Private Shared resourceMan As Global.System.Resources.ResourceManager
     

@@ -6,82 +6,47 @@ Imports System
 '''<summary>
 '''  A strongly-typed resource class, for looking up localized strings, etc.
 '''</summary>
-<Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "17.0.0.0"),  _
- Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
- Global.Microsoft.VisualBasic.HideModuleNameAttribute()>  _
-Friend Module Resources
+Partial Friend Class Resources
 
-    Private resourceMan As Global.System.Resources.ResourceManager
-
-    Private resourceCulture As Global.System.Globalization.CultureInfo
-
-    '''<summary>
-    '''  Returns the cached ResourceManager instance used by this class.
-    '''</summary>
-    <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
-    Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
-        Get
-            If Object.ReferenceEquals(resourceMan, Nothing) Then
-                Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("Resources", GetType(Resources).Assembly)
-                resourceMan = temp
-            End If
-            Return resourceMan
-        End Get
-    End Property
-
-    '''<summary>
-    '''  Overrides the current thread's CurrentUICulture property for all
-    '''  resource lookups using this strongly typed resource class.
-    '''</summary>
-    <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
-    Friend Property Culture() As Global.System.Globalization.CultureInfo
-        Get
-            Return resourceCulture
-        End Get
-        Set
-            resourceCulture = value
-        End Set
-    End Property
-
-    Friend ReadOnly Property __arduino_logo() As System.Drawing.Bitmap
+    Friend Shared ReadOnly Property __arduino_logo() As System.Drawing.Bitmap
         Get
             Dim obj As Object = ResourceManager.GetObject("__arduino-logo", resourceCulture)
             Return CType(obj,System.Drawing.Bitmap)
         End Get
     End Property
 
-    Friend ReadOnly Property _1() As System.Drawing.Bitmap
+    Friend Shared ReadOnly Property _1() As System.Drawing.Bitmap
         Get
             Dim obj As Object = ResourceManager.GetObject("_1", resourceCulture)
             Return CType(obj,System.Drawing.Bitmap)
         End Get
     End Property
 
-    Friend ReadOnly Property _2() As System.Drawing.Bitmap
+    Friend Shared ReadOnly Property _2() As System.Drawing.Bitmap
         Get
             Dim obj As Object = ResourceManager.GetObject("_2", resourceCulture)
             Return CType(obj,System.Drawing.Bitmap)
         End Get
     End Property
 
-    Friend ReadOnly Property _3() As System.Drawing.Bitmap
+    Friend Shared ReadOnly Property _3() As System.Drawing.Bitmap
         Get
             Dim obj As Object = ResourceManager.GetObject("_3", resourceCulture)
             Return CType(obj,System.Drawing.Bitmap)
         End Get
     End Property
 
-    Friend ReadOnly Property Image5() As System.Drawing.Bitmap
+    Friend Shared ReadOnly Property Image5() As System.Drawing.Bitmap
         Get
             Dim obj As Object = ResourceManager.GetObject("ciz", resourceCulture)
             Return CType(obj,System.Drawing.Bitmap)
         End Get
     End Property
 
-    Friend ReadOnly Property mus128() As System.Drawing.Bitmap
+    Friend Shared ReadOnly Property mus128() As System.Drawing.Bitmap
         Get
             Dim obj As Object = ResourceManager.GetObject("mus128", resourceCulture)
             Return CType(obj,System.Drawing.Bitmap)
         End Get
     End Property
-End Module
+End Class

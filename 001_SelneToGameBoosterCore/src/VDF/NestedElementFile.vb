@@ -3,7 +3,7 @@ Imports System.Collections.Generic
 
 Namespace VDF
 
-    Public Class NestedElementFile
+    Public Class VdfFile
 
         ''' <summary>
         ''' ReadOnly fixes only the dictionary reference, so its entries can still change.

@@ -1,0 +1,51 @@
+Imports System.Reflection
+Imports System.Threading
+Imports NUnit.Framework
+Imports SelneTo.GameBooster.Core
+Imports SelneTo.GameBooster.Core.VDF
+
+<TestFixture>
+Public Class RegistryMonitorTests
+
+    <Test>
+    Public Sub FilterIsFixedOnceMonitoringRuns()
+        Dim monitor As New RegistryMonitor("HKEY_CURRENT_USER\Software")
+        monitor.RegChangeNotifyFilter = RegistryChangeFilters.Keys Or RegistryChangeFilters.Values
+        Assert.That(monitor.RegChangeNotifyFilter, [Is].EqualTo(RegistryChangeFilters.Keys Or RegistryChangeFilters.Values))
+
+        ' The files hold no start method: the watcher thread is set as a start would set it.
+        Dim worker As New Thread(Sub() Thread.Sleep(50))
+        worker.Start()
+        GetType(RegistryMonitor).GetField("monitorThread", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(monitor, worker)
+        Assert.That(monitor.IsMonitoring, [Is].True)
+        Assert.Throws(Of InvalidOperationException)(Sub() monitor.RegChangeNotifyFilter = RegistryChangeFilters.Security)
+        Assert.That(monitor.RegChangeNotifyFilter, [Is].EqualTo(RegistryChangeFilters.Keys Or RegistryChangeFilters.Values))
+
+        monitor.Dispose()
+        Assert.That(monitor.IsMonitoring, [Is].False)
+        monitor.Dispose()
+    End Sub
+
+End Class
+
+<TestFixture>
+Public Class VdfTests
+
+    <Test>
+    Public Sub ElementsIgnoreChangesOnceReady()
+        Dim element As New VdfElement With {.Name = "AppState", .Value = "1"}
+        Dim children As New Dictionary(Of String, VdfElement) From {{"name", New VdfElement With {.Name = "name"}}}
+        element.Children = children
+        element.Ready = True
+        element.Name = "Other"
+        element.Value = "2"
+        element.Children = New Dictionary(Of String, VdfElement)
+        DirectCast(element, NestedElement).Children = New Dictionary(Of String, NestedElement)
+        Assert.That(element.Name, [Is].EqualTo("AppState"))
+        Assert.That(element.Value, [Is].EqualTo("1"))
+        Assert.That(element.Children, [Is].SameAs(children))
+        Assert.That(DirectCast(element, NestedElement).Children, [Is].Null)
+        Assert.That(GetType(SteamConfigFile).BaseType, [Is].EqualTo(GetType(VdfFile)))
+    End Sub
+
+End Class
