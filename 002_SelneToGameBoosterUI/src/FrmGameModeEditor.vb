@@ -51,6 +51,20 @@ Public Class FrmGameModeEditor
 
 	End Sub
 
+	''' <summary>
+	''' The game mode and the component names this editor was given, one per line.
+	''' </summary>
+	Private Function FormDebuggerLog() As String
+		Dim log As New Text.StringBuilder()
+		log.AppendLine(String.Concat("Game Mode: ", gameMode))
+		If componentNames IsNot Nothing Then
+			For Each component In componentNames
+				log.AppendLine(String.Concat(component.Key, ": ", component.Value))
+			Next
+		End If
+		Return log.ToString()
+	End Function
+
 	Public ReadOnly Property DebuggerLog() As String Implements IDebugLoggable.DebuggerLog
 		Get
 			Return FormDebuggerLog()
