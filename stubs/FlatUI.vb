@@ -146,3 +146,11 @@ Namespace SelneTo.FlatUI.Controls
     End Class
 
 End Namespace
+
+Namespace SelneTo.FlatUI.General
+
+    Public Class MDIClientController
+        Inherits System.ComponentModel.Component
+    End Class
+
+End Namespace

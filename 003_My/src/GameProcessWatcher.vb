@@ -46,6 +46,16 @@ Partial Friend Class GameProcessWatcher
     ''' RunState has no zero member, so an unassigned RunState value matches neither Running nor
     ''' Stopped.
     ''' </summary>
+    ''' <summary>
+    ''' Stops the registry monitor and the worker; only the first call acts.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If _disposedValue Then Return
+        If _registryMonitor IsNot Nothing Then _registryMonitor.Dispose()
+        If _worker IsNot Nothing Then _worker.Dispose()
+        _disposedValue = True
+    End Sub
+
     Public Enum RunState
         Running = 1
         Stopped = 2

@@ -43,6 +43,15 @@ Partial Class HardwareMonitor : Implements IDisposable
 
 #End Region
 
+    ''' <summary>
+    ''' Releases the component workers.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each worker In {CpuMonitor, GpuMonitor, MotherboardMonitor, DiskDevicesMonitor}
+            If worker IsNot Nothing Then worker.Dispose()
+        Next
+    End Sub
+
     Public Shared Property AutoStart As Boolean
     Public Shared Property GameModeEnabled As Boolean
     Public Shared Property NotificationsEnabled As Boolean

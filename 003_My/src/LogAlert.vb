@@ -31,6 +31,13 @@ Class LogAlert
 
 #Region "Event Handlers"
 
+    ''' <summary>
+    ''' Redraws the window in the language now chosen.
+    ''' </summary>
+    Private Sub InitLanguage()
+        Me.Refresh()
+    End Sub
+
     Sub FrmLiveSystemUsage_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) _
     Handles Me.FormClosed
 

@@ -22,7 +22,7 @@ Partial Class MainForm
 #Region "Private Members"
 
     ' ReSharper disable NotAccessedField.Local
-    Private ReadOnly myGamesWindow As MyGamesForm
+    Private ReadOnly myGamesWindow As GameLibraryForm
     Private ReadOnly myProcessMonitor As ProcessMonitor
     Private ReadOnly myGameProcessWatcher As GameProcessWatcher
     Private ReadOnly myHardwareMonitor As HardwareMonitor
@@ -66,6 +66,25 @@ Partial Class MainForm
     Private AlertNumWithoutAction As Integer = 0
     Private LiveOptimizeCount As Integer
     Private Const MAX_ALERT_NUM_WITHOUT_ACTION As Integer = 5
+
+#End Region
+
+#Region "Window"
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    ''' <summary>
+    ''' Closes the main window, which ends the program.
+    ''' </summary>
+    Public Sub OnMainFormClose() Implements IMainForm.OnMainFormClose
+        Me.Close()
+    End Sub
+
+    Private Sub ExitMenuItem_Click(sender As Object, e As EventArgs) Handles ExitMenuItem.Click
+        OnMainFormClose()
+    End Sub
 
 #End Region
 

@@ -57,6 +57,16 @@ Partial Friend Class LogWriter
 #End Region
 
     ''' <summary>
+    ''' Closes the shared log file; only the first call acts.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If disposedValue Then Return
+        If _logFile IsNot Nothing Then _logFile.Dispose()
+        _logFile = Nothing
+        disposedValue = True
+    End Sub
+
+    ''' <summary>
     ''' The values rise with severity, so two levels can be compared as numbers.
     ''' </summary>
     Public Enum LogLevel
@@ -74,6 +84,18 @@ Partial Friend Class ObjectListFilter
     ''' ReadOnly means the filter text can only be assigned when the filter is constructed.
     ''' </summary>
     Private ReadOnly _filterText As String
+
+    ''' <summary>
+    ''' Keeps an object whose text holds the filter text, in any case; an empty filter keeps all.
+    ''' </summary>
+    Public Function Filter(modelObject As Object) As Boolean Implements IModelFilter.Filter
+        If String.IsNullOrEmpty(_filterText) Then Return True
+        Return modelObject IsNot Nothing AndAlso modelObject.ToString().IndexOf(_filterText, StringComparison.OrdinalIgnoreCase) >= 0
+    End Function
 End Class
 
 #End Region
+
+' The type of AppState._currentSession; its name is kept as the file gives it, and it holds no members.
+Friend Class xYT4hJMr2ZGAvk9uYGFPughYy_LcgeFrsIa6tIRJgkzADtqFa6QPbwtgNYfQm2aXN9ercC_H6KWDoQFKkTZa7aU
+End Class

@@ -49,4 +49,12 @@ Partial Friend Class MainForm
 
 #End Region
 
+
+    ''' <summary>
+    ''' Closes this window when the main window closes.
+    ''' </summary>
+    Public Sub OnMainFormClose() Implements IMainForm.OnMainFormClose
+        Me.Close()
+    End Sub
+
 End Class

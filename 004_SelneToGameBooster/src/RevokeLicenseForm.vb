@@ -6,4 +6,11 @@ Partial Friend NotInheritable Class RevokeLicenseForm
 
     Private response As OperationResponse = Nothing
 
+    ''' <summary>
+    ''' Closes this window when the main window closes.
+    ''' </summary>
+    Public Sub OnMainFormClose() Implements SelneTo.GameBooster.UI.IMainForm.OnMainFormClose
+        Me.Close()
+    End Sub
+
 End Class

@@ -117,6 +117,15 @@ Partial Class TweaksForm
             End Set
         End Property
         Private _compatibility As TweakCompatibility
+
+        ''' <summary>
+        ''' A copy of the item, with its own list of the same registry value records.
+        ''' </summary>
+        Public Function Clone() As Object Implements ICloneable.Clone
+            Dim copy = DirectCast(MemberwiseClone(), TweakItem)
+            If RegistryEntries IsNot Nothing Then copy.RegistryEntries = New List(Of RegistryEntry)(RegistryEntries)
+            Return copy
+        End Function
     End Class
     ''' <summary>
     ''' All fields are ReadOnly, so a record's contents are fixed once it is built; copying the
