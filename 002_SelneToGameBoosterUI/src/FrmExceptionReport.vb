@@ -11,6 +11,15 @@ Public NotInheritable Class FrmExceptionReport
 
 	Private ReadOnly _theme As IFlatControlTheme
 
+	Public Sub New(errorReport As String, Optional theme As IFlatControlTheme = Nothing)
+
+		InitializeComponent()
+		_errorReport = errorReport
+		_theme = theme
+		ExceptionTextBox.Text = errorReport
+
+	End Sub
+
 	Private Sub FrmError_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 		If _theme IsNot Nothing Then Me.ChangeVisualStyle(_theme)
