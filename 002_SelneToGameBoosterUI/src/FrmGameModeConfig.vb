@@ -345,6 +345,21 @@ Partial Public NotInheritable Class FrmGameModeConfig
 
     Private ReadOnly _dlgUpgrade As FrmUpgrade
 
+#Region "Constructors"
+
+    ''' <summary>
+    ''' Creates the window for the given edition, operating system version and installed memory
+    ''' size in GB.
+    ''' </summary>
+    Public Sub New(edition As EditionType, osVersion As Version, installedMemorySize As Double)
+        InitializeComponent()
+        _edition = edition
+        _osVersion = osVersion
+        _installedMemorySize = installedMemorySize
+    End Sub
+
+#End Region
+
 #Region "Public Properties"
 
     ''' <summary>

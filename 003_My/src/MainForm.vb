@@ -82,6 +82,11 @@ Partial Class MainForm
         Me.Close()
     End Sub
 
+    Private Sub GameModeConfigMenuItem_Click(sender As Object, e As EventArgs) Handles GameModeConfigMenuItem.Click
+        mGameModeConfiguration = New FrmGameModeConfig(mCurrentEdition, Environment.OSVersion.Version, My.Computer.Info.TotalPhysicalMemory / 1024 ^ 3)
+        mGameModeConfiguration.Show()
+    End Sub
+
     Private Sub ExitMenuItem_Click(sender As Object, e As EventArgs) Handles ExitMenuItem.Click
         OnMainFormClose()
     End Sub
