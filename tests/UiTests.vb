@@ -12,6 +12,29 @@ Public Class StartTests
         Return owner.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner)
     End Function
 
+    ''' <summary>
+    ''' Runs open, which shows a modal dialog of type T; once T is open, inspect sees it and it is closed.
+    ''' </summary>
+    Private Shared Sub ShowModal(Of T As Form)(open As Action, inspect As Action(Of T))
+        Dim seen As Boolean
+        Using tick As New Timer With {.Interval = 50}
+            AddHandler tick.Tick, Sub()
+                                      Dim dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                      If dialog Is Nothing OrElse Not dialog.Visible Then Return
+                                      tick.Stop()
+                                      seen = True
+                                      Try
+                                          inspect(dialog)
+                                      Finally
+                                          dialog.Close()
+                                      End Try
+                                  End Sub
+            tick.Start()
+            open()
+        End Using
+        Assert.That(seen, [Is].True)
+    End Sub
+
     <Test>
     Public Sub MainFormOpensWithTrayMenuAndClosesCleanly()
         Dim main As New MainForm()
@@ -53,6 +76,76 @@ Public Class StartTests
                                         "Installed Memory Size (GB): " & (My.Computer.Info.TotalPhysicalMemory / 1024 ^ 3).ToString()}))
         config.Close()
         main.Close()
+    End Sub
+
+    <Test>
+    Public Sub GameModeEditorOpensFromConfigMenuForTheChosenList()
+        Using config As New FrmGameModeConfig(SelneTo.GameBooster.Core.SharedPreferences.EditionType.Free, New Version(10, 0), 8)
+            config.Show()
+            ShowModal(Of FrmGameModeEditor)(Sub() config.MnuItmEditSrvcs.PerformClick(),
+                                             Sub(editor) Assert.That(editor.DebuggerLog, [Is].EqualTo("Game Mode: Edit Services" & Environment.NewLine)))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub GameModeEditorStartsWorkerWithNamesAndOkNeedsValidChildren()
+        Dim names As New Dictionary(Of String, String) From {{"svc", "Service"}}
+        Using editor As New FrmGameModeEditor("Mode", names)
+            Dim given As Object = Nothing
+            AddHandler editor.ComponentsWorker.DoWork, Sub(sender, e) given = e.Argument
+            Dim valid As Boolean
+            AddHandler editor.ComponentsComboBox.Validating, Sub(sender, e) e.Cancel = Not valid
+            editor.Show()
+            Dim waited = Stopwatch.StartNew()
+            While given Is Nothing AndAlso waited.ElapsedMilliseconds < 5000
+                Application.DoEvents()
+            End While
+            Assert.That(given, [Is].SameAs(names))
+            editor.OkButton.PerformClick()
+            Assert.That(editor.DialogResult, [Is].EqualTo(DialogResult.None))
+            valid = True
+            editor.OkButton.PerformClick()
+            Assert.That(editor.DialogResult, [Is].EqualTo(DialogResult.OK))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub UpdateCheckOpensFromTrayMenuWithEditionAndLicence()
+        Dim main As New MainForm()
+        AppState._licenseInfo = New SelneTo.GameBooster.Core.LicensingHelper.LicenseInfo()
+        ShowModal(Of FrmUpdateCheck)(Sub() main.CheckUpdatesMenuItem.PerformClick(),
+                                     Sub(dialog)
+                                         Assert.That(FieldOf(dialog, "SelectedEdition"), [Is].EqualTo(SelneTo.GameBooster.Core.SharedPreferences.EditionType.Free))
+                                         Assert.That(FieldOf(dialog, "LicenseInfo"), [Is].SameAs(AppState._licenseInfo))
+                                         Assert.That(dialog.BtnAction.Visible, [Is].True)
+                                     End Sub)
+        AppState._licenseInfo = Nothing
+        main.Close()
+    End Sub
+
+    <Test>
+    Public Sub LiveOptimizeLogOpensFromTrayMenuAndOpensAnewAfterClosing()
+        Dim main As New MainForm()
+        main.LiveOptimizeLogMenuItem.PerformClick()
+        Dim first = AppState._mainWindow
+        Assert.That(first.Visible, [Is].True)
+        first.Close()
+        Assert.That(first.IsDisposed, [Is].True)
+        main.LiveOptimizeLogMenuItem.PerformClick()
+        Assert.That(AppState._mainWindow, [Is].Not.SameAs(first))
+        Assert.That(AppState._mainWindow.Visible, [Is].True)
+        AppState._mainWindow.Close()
+        main.Close()
+    End Sub
+
+    <Test>
+    Public Sub AlertsOpenWithTheirDesignersControls()
+        For Each alert As Form In {New AlarmDialog(), New StartedAlert(), New OptimizeAlert(), New OptimizerAlertForm()}
+            Using alert
+                alert.Show()
+                Assert.That(alert.Controls.Count, [Is].GreaterThan(0), alert.Name)
+            End Using
+        Next
     End Sub
 
 End Class

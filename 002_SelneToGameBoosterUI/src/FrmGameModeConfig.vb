@@ -358,6 +358,15 @@ Partial Public NotInheritable Class FrmGameModeConfig
         _installedMemorySize = installedMemorySize
     End Sub
 
+    ''' <summary>
+    ''' Opens the editor for the list that the chosen menu item names.
+    ''' </summary>
+    Private Sub MnuItmEdit_Click(sender As Object, e As EventArgs) Handles MnuItmEditPrcs.Click, MnuItmEditSrvcs.Click, MnuItmEditSchTasks.Click, MnuItmEditExcludedPrcs.Click, MnuItmEditExcludedSrvcs.Click, MnuItmEditExcludedSchTasks.Click
+        Using editor As New FrmGameModeEditor(DirectCast(sender, ToolStripItem).Text, New Dictionary(Of String, String), _appTheme)
+            editor.ShowDialog(Me)
+        End Using
+    End Sub
+
 #End Region
 
 #Region "Public Properties"

@@ -27,6 +27,16 @@ Public Class FrmGameModeEditor
 
 	Private ReadOnly _theme As IFlatControlTheme
 
+	''' <summary>
+	''' Creates the editor for the given game mode, its component names and an optional theme.
+	''' </summary>
+	Public Sub New(gameMode As String, componentNames As Dictionary(Of String, String), Optional theme As IFlatControlTheme = Nothing)
+		InitializeComponent()
+		Me.gameMode = gameMode
+		Me.componentNames = componentNames
+		_theme = theme
+	End Sub
+
 	Private Sub FrmModeEditor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 		If _theme IsNot Nothing Then Me.ChangeVisualStyle(_theme)

@@ -87,6 +87,17 @@ Partial Class MainForm
         mGameModeConfiguration.Show()
     End Sub
 
+    Private Sub CheckUpdatesMenuItem_Click(sender As Object, e As EventArgs) Handles CheckUpdatesMenuItem.Click
+        Using dlgUpdateCheck As New FrmUpdateCheck(mCurrentEdition, _licenseInfo)
+            dlgUpdateCheck.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub LiveOptimizeLogMenuItem_Click(sender As Object, e As EventArgs) Handles LiveOptimizeLogMenuItem.Click
+        If _mainWindow Is Nothing OrElse _mainWindow.IsDisposed Then _mainWindow = New LogAlert()
+        _mainWindow.Show()
+    End Sub
+
     Private Sub ExitMenuItem_Click(sender As Object, e As EventArgs) Handles ExitMenuItem.Click
         OnMainFormClose()
     End Sub
