@@ -49,3 +49,26 @@ Public Class VdfTests
     End Sub
 
 End Class
+
+<TestFixture>
+Public Class PartFourTests
+
+    <Test>
+    Public Sub TweakCloneCopiesTheEntryListAndNodeJoinsItsParent()
+        Dim itemType = GetType(SelneTo.GameBooster.TweaksForm).GetNestedType("TweakItem", BindingFlags.NonPublic)
+        Dim item = Activator.CreateInstance(itemType, True)
+        itemType.GetProperty("Title").SetValue(item, "Visual effects")
+        Dim entries = Activator.CreateInstance(itemType.GetField("RegistryEntries").FieldType)
+        itemType.GetField("RegistryEntries").SetValue(item, entries)
+        Dim copy = DirectCast(item, ICloneable).Clone()
+        Assert.That(copy, [Is].Not.SameAs(item))
+        Assert.That(itemType.GetProperty("Title").GetValue(copy), [Is].EqualTo("Visual effects"))
+        Assert.That(itemType.GetField("RegistryEntries").GetValue(copy), [Is].Not.SameAs(entries))
+
+        Dim root As New Aga.Controls.Tree.Node()
+        Dim node As New SelneTo.GameBooster.PerfMonNodeInfo(root) With {.DataName = "CPU"}
+        Assert.That(root.Nodes, [Is].EqualTo({node}))
+        Assert.That(node.Parent, [Is].SameAs(root))
+    End Sub
+
+End Class

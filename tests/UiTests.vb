@@ -148,4 +148,38 @@ Public Class StartTests
         Next
     End Sub
 
+    ''' <summary>
+    ''' Runs click and checks that it shows a window of type T, which is then closed.
+    ''' </summary>
+    Private Shared Sub AssertOpens(Of T As Form)(click As Action)
+        click()
+        Dim window = Application.OpenForms.OfType(Of T)().Single()
+        Assert.That(window.Visible AndAlso window.Controls.Count > 0, [Is].True, GetType(T).Name)
+        window.Close()
+    End Sub
+
+    <Test>
+    Public Sub GameBoosterWindowOpensFromTrayWithThemeAndOpensEachWindow()
+        Dim main As New MainForm()
+        AssertOpens(Of SelneTo.GameBooster.GameLibraryForm)(AddressOf main.MyGamesMenuItem.PerformClick)
+        AssertOpens(Of SelneTo.GameBooster.PerfMonForm)(AddressOf main.SysMonitorMenuItem.PerformClick)
+        AssertOpens(Of SelneTo.GameBooster.SettingsForm)(AddressOf main.SettingsMenuItem.PerformClick)
+        main.GameBoosterMenuItem.PerformClick()
+        Dim booster = Application.OpenForms.OfType(Of SelneTo.GameBooster.MainForm)().Single()
+        Assert.That(FieldOf(booster, "CurrentTheme"), [Is].InstanceOf(Of ApplicationThemes.LightTheme)())
+        AssertOpens(Of SelneTo.GameBooster.GameLibraryForm)(AddressOf booster.BtnMyGames.PerformClick)
+        AssertOpens(Of SelneTo.GameBooster.PerfMonForm)(AddressOf booster.ItmSysPerformance.PerformClick)
+        AssertOpens(Of SelneTo.GameBooster.SystemInfoForm)(AddressOf booster.ItmSysDiagnostics.PerformClick)
+        AssertOpens(Of SelneTo.GameBooster.SystemInfoForm)(AddressOf booster.BtnSysDiagnostics.PerformClick)
+        AssertOpens(Of SelneTo.GameBooster.TweaksForm)(AddressOf booster.ItmSysOptimizer.PerformClick)
+        AssertOpens(Of SelneTo.GameBooster.TweaksForm)(AddressOf booster.BtnSysOptimizer.PerformClick)
+        AssertOpens(Of SelneTo.GameBooster.SettingsForm)(AddressOf booster.ItmSettings.PerformClick)
+        AssertOpens(Of SelneTo.GameBooster.AboutForm)(AddressOf booster.ItmAbout.PerformClick)
+        AssertOpens(Of SelneTo.GameBooster.LicenseForm)(AddressOf booster.ItmActivate.PerformClick)
+        AssertOpens(Of SelneTo.GameBooster.LicenseForm)(AddressOf booster.BtnFooterActivate.PerformClick)
+        booster.OnMainFormClose()
+        Assert.That(booster.IsDisposed, [Is].True)
+        main.Close()
+    End Sub
+
 End Class

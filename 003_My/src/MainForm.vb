@@ -11,6 +11,7 @@ Imports SelneTo.GameBooster.MonitorEngine.Events
 Imports SelneTo.GameBooster.Scheduler
 Imports SelneTo.GameBooster.Scheduler.Events
 Imports SelneTo.GameBooster.UI
+Imports SelneTo.GameBooster.UI.ApplicationThemes
 
 Imports System.Threading
 
@@ -96,6 +97,22 @@ Partial Class MainForm
     Private Sub LiveOptimizeLogMenuItem_Click(sender As Object, e As EventArgs) Handles LiveOptimizeLogMenuItem.Click
         If _mainWindow Is Nothing OrElse _mainWindow.IsDisposed Then _mainWindow = New LogAlert()
         _mainWindow.Show()
+    End Sub
+
+    Private Sub GameBoosterMenuItem_Click(sender As Object, e As EventArgs) Handles GameBoosterMenuItem.Click
+        Call New SelneTo.GameBooster.MainForm(New LightTheme()).Show()
+    End Sub
+
+    Private Sub MyGamesMenuItem_Click(sender As Object, e As EventArgs) Handles MyGamesMenuItem.Click
+        Call New GameLibraryForm().Show()
+    End Sub
+
+    Private Sub SysMonitorMenuItem_Click(sender As Object, e As EventArgs) Handles SysMonitorMenuItem.Click
+        Call New PerfMonForm().Show()
+    End Sub
+
+    Private Sub SettingsMenuItem_Click(sender As Object, e As EventArgs) Handles SettingsMenuItem.Click
+        Call New SettingsForm().Show()
     End Sub
 
     Private Sub ExitMenuItem_Click(sender As Object, e As EventArgs) Handles ExitMenuItem.Click

@@ -2,6 +2,7 @@ Imports ComponentFactory.Krypton.Toolkit
 Imports SelneTo
 Imports SelneTo.FlatUI.Controls
 
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Friend Class AboutForm
     Inherits FlatUI.FlatForm
 

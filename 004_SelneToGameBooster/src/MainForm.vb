@@ -49,6 +49,38 @@ Partial Friend Class MainForm
 
 #End Region
 
+    Public Sub New(theme As BaseTheme)
+        InitializeComponent()
+        CurrentTheme = theme
+    End Sub
+
+    Private Sub BtnMyGames_Click(sender As Object, e As EventArgs) Handles BtnMyGames.Click
+        Call New GameLibraryForm().Show()
+    End Sub
+
+    Private Sub ItmSysPerformance_Click(sender As Object, e As EventArgs) Handles ItmSysPerformance.Click
+        Call New PerfMonForm().Show()
+    End Sub
+
+    Private Sub ItmSysDiagnostics_Click(sender As Object, e As EventArgs) Handles ItmSysDiagnostics.Click, BtnSysDiagnostics.Click
+        Call New SystemInfoForm().Show()
+    End Sub
+
+    Private Sub ItmSysOptimizer_Click(sender As Object, e As EventArgs) Handles ItmSysOptimizer.Click, BtnSysOptimizer.Click
+        Call New TweaksForm().Show()
+    End Sub
+
+    Private Sub ItmSettings_Click(sender As Object, e As EventArgs) Handles ItmSettings.Click
+        Call New SettingsForm().Show()
+    End Sub
+
+    Private Sub ItmAbout_Click(sender As Object, e As EventArgs) Handles ItmAbout.Click
+        Call New AboutForm().Show()
+    End Sub
+
+    Private Sub ItmActivate_Click(sender As Object, e As EventArgs) Handles ItmActivate.Click, BtnFooterActivate.Click
+        Call New LicenseForm().Show()
+    End Sub
 
     ''' <summary>
     ''' Closes this window when the main window closes.
