@@ -43,10 +43,6 @@ Partial Friend Class GameProcessWatcher
 #End Region
 
     ''' <summary>
-    ''' RunState has no zero member, so an unassigned RunState value matches neither Running nor
-    ''' Stopped.
-    ''' </summary>
-    ''' <summary>
     ''' Stops the registry monitor and the worker; only the first call acts.
     ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -56,6 +52,10 @@ Partial Friend Class GameProcessWatcher
         _disposedValue = True
     End Sub
 
+    ''' <summary>
+    ''' RunState has no zero member, so an unassigned RunState value matches neither Running nor
+    ''' Stopped.
+    ''' </summary>
     Public Enum RunState
         Running = 1
         Stopped = 2
