@@ -72,3 +72,14 @@ Public Class PartFourTests
     End Sub
 
 End Class
+
+<TestFixture>
+Public Class ThumbbuttonTests
+
+    <Test>
+    Public Sub FlagsFollowTheWideTipAsInTheNativeStructure()
+        Dim tip = Runtime.InteropServices.Marshal.OffsetOf(GetType(Thumbbutton), "SzTip").ToInt32()
+        Assert.That(Runtime.InteropServices.Marshal.OffsetOf(GetType(Thumbbutton), "flags").ToInt32(), [Is].EqualTo(tip + 520))
+    End Sub
+
+End Class

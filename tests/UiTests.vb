@@ -8,6 +8,11 @@ Imports SelneTo.GameBooster.UI
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class StartTests
 
+    Private NotInheritable Class ThemeWithoutFont
+        Implements SelneTo.FlatUI.Themes.IFlatControlTheme
+        Public ReadOnly Property MainFont As Drawing.Font Implements SelneTo.FlatUI.Themes.IFlatControlTheme.MainFont
+    End Class
+
     Private Shared Function FieldOf(owner As Object, name As String) As Object
         Return owner.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner)
     End Function
@@ -61,6 +66,12 @@ Public Class StartTests
             report.ContinueButton.PerformClick()
             Assert.That(main.Visible, [Is].True)
             Assert.That(report.IsDisposed, [Is].True)
+        End Using
+        Using themed As New FrmExceptionReport("boom", New ThemeWithoutFont())
+            themed.Show()
+            themed.DetailsCheckBox.Checked = True
+            Assert.That(themed.MainPanel.Visible, [Is].True)
+            themed.Close()
         End Using
         main.Close()
     End Sub

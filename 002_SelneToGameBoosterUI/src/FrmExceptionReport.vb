@@ -52,8 +52,7 @@ Public NotInheritable Class FrmExceptionReport
 		If _theme Is Nothing Then
 			MainPanel.Visible = DetailsCheckBox.Checked
 		Else
-			' With a theme, the details appear only if the theme has a main font.
-			MainPanel.Visible = (DetailsCheckBox.Checked AndAlso _theme.MainFont IsNot Nothing)
+			MainPanel.Visible = DetailsCheckBox.Checked
 		End If
 
 		' When expanded, the form ends 15 pixels below the bottom panel; when collapsed, only the

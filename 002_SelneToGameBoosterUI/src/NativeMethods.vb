@@ -173,7 +173,7 @@ Friend Class NativeMethods
     ''' valueBuffer to match it; a nonzero return is an error code.
     ''' </summary>
     <DllImport("msi.dll", EntryPoint:="MsiGetProductInfo", CharSet:=CharSet.Unicode, SetLastError:=True)>
-    Friend Shared Function MsiGetProductInfo(product As String, [property] As String, <Out> valueBuffer As StringBuilder, ByRef bufferLength As Integer) As ULong
+    Friend Shared Function MsiGetProductInfo(product As String, [property] As String, <Out> valueBuffer As StringBuilder, ByRef bufferLength As Integer) As UInteger
     End Function
 
     ''' <summary>
@@ -397,7 +397,7 @@ Friend Class NativeMethods
         WM_PRINTCLIENT = 792
         WM_HSCROLL = 276
         WM_VSCROLL = 277
-        WM_SIZING = 4356
+        WM_SIZING = 532
         WM_LBUTTONUP = 514
         WM_REFLECT = 8192
         WM_NOFITY = 78

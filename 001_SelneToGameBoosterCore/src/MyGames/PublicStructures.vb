@@ -200,20 +200,21 @@ Namespace MyGames
 End Namespace
 
 ''' <summary>
-''' Mirrors the native THUMBBUTTON structure field by field. A VB Structure is laid out
-''' sequentially by default, so field order and types must stay as they are for the array passed
-''' to ThumbBarAddButtons and ThumbBarUpdateButtons.
+''' Mirrors the native THUMBBUTTON structure field by field, laid out sequentially with a Unicode
+''' tip, so field order and types must stay as they are for the array passed to ThumbBarAddButtons
+''' and ThumbBarUpdateButtons.
 ''' </summary>
+<StructLayout(LayoutKind.Sequential, CharSet:=CharSet.Unicode)>
 Public Structure Thumbbutton
     Private mask As ThumbButtonMask
     Private id As UInteger
     Private bitmap As UInteger
     Private icon As IntPtr
-    Private flags As ThumbButtonFlags
     ''' <summary>
-    ''' Marshalled as a fixed inline buffer of 260 characters. A longer tip is truncated so that
-    ''' it fits, including its terminating null.
+    ''' Marshalled as a fixed inline buffer of 260 wide characters. A longer tip is truncated so
+    ''' that it fits, including its terminating null.
     ''' </summary>
     <MarshalAs(UnmanagedType.ByValTStr, SizeConst:=260)>
     Public SzTip As String
+    Private flags As ThumbButtonFlags
 End Structure
