@@ -49,11 +49,7 @@ Public NotInheritable Class FrmExceptionReport
 	Private Sub ChkDetails_CheckedChanged(sender As Object, e As EventArgs) Handles DetailsCheckBox.CheckedChanged
 
 		'Show error console?
-		If _theme Is Nothing Then
-			MainPanel.Visible = DetailsCheckBox.Checked
-		Else
-			MainPanel.Visible = DetailsCheckBox.Checked
-		End If
+		MainPanel.Visible = DetailsCheckBox.Checked
 
 		' When expanded, the form ends 15 pixels below the bottom panel; when collapsed, only the
 		' header's height remains.
