@@ -7,7 +7,7 @@ Friend Class DebugLogger
     ' Dedicated StringBuilder for logging
     Private Shared LogBuilder As New StringBuilder()
 
-    ' Example enum for log levels
+    ' Severity levels of a log entry
     Public Enum LogLevel
         [Info]
         [Warning]

@@ -326,7 +326,7 @@ Partial Public NotInheritable Class FrmGameModeConfig
     Private ReadOnly _schTasksComLock As Object
 
     Private ReadOnly _appTheme As IFlatControlTheme
-    Private ReadOnly _toolStipRenderer As ToolStripProfessionalRenderer
+    Private ReadOnly _toolStripRenderer As ToolStripProfessionalRenderer
 
     ''' <summary>
     ''' These arrays are Shared, so every form instance uses the same arrays. ReadOnly fixes the

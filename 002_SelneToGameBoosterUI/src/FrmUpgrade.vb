@@ -17,7 +17,7 @@ Partial Public NotInheritable Class FrmUpgrade
     ''' <summary>
     ''' Captured once, when the form instance is constructed.
     ''' </summary>
-    Private ReadOnly _FlatThemeTmp As IFlatControlTheme = FlatThemeManager.GetCurrentTheme
+    Private ReadOnly _FlatTheme As IFlatControlTheme = FlatThemeManager.GetCurrentTheme
     ''' <summary>
     ''' Version of the assembly containing this form, read through reflection at construction.
     ''' </summary>

@@ -214,7 +214,7 @@ Friend Class NativeMethods
         INSTALLSTATE_ABSENT = 2
         INSTALLSTATE_LOCAL = 3
         INSTALLSTATE_SOURCE = 4
-        ALLSTATE_DEFAULT = 5
+        INSTALLSTATE_DEFAULT = 5
     End Enum
 
     ''' <summary>
@@ -382,7 +382,7 @@ Friend Class NativeMethods
     End Enum
 
     ''' <summary>
-    ''' Windows Forms adds WM_REFLECT to a reflected message id, so a reflected WM_NOFITY arrives as
+    ''' Windows Forms adds WM_REFLECT to a reflected message id, so a reflected WM_NOTIFY arrives as
     ''' 8192 + 78 = 8270.
     ''' </summary>
     Friend Enum WindowMessage As Integer
@@ -400,7 +400,7 @@ Friend Class NativeMethods
         WM_SIZING = 532
         WM_LBUTTONUP = 514
         WM_REFLECT = 8192
-        WM_NOFITY = 78
+        WM_NOTIFY = 78
         WM_SHOWWINDOW = 24
         WM_WINDOWPOSCHANGED = 71
         WM_STYLECHANGED = 125

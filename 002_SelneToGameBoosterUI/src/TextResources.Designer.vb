@@ -8,7 +8,7 @@ Imports System
 '''</summary>
 <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "17.0.0.0"),  _
  Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-Friend Class Resources3
+Friend Class TextResources
     
     Private Shared resourceMan As Global.System.Resources.ResourceManager
     
@@ -21,7 +21,7 @@ Friend Class Resources3
     Friend Shared ReadOnly Property Manager() As Global.System.Resources.ResourceManager
         Get
             If Object.ReferenceEquals(resourceMan, Nothing) Then
-                Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("My.Resources.res", GetType(Resources3).Assembly)
+                Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("My.Resources.res", GetType(TextResources).Assembly)
                 resourceMan = temp
             End If
             Return resourceMan
