@@ -138,14 +138,14 @@ Public Class StartTests
     Public Sub LiveOptimizeLogOpensFromTrayMenuAndOpensAnewAfterClosing()
         Dim main As New MainForm()
         main.LiveOptimizeLogMenuItem.PerformClick()
-        Dim first = AppState._mainWindow
+        Dim first = AppState._logAlert
         Assert.That(first.Visible, [Is].True)
         first.Close()
         Assert.That(first.IsDisposed, [Is].True)
         main.LiveOptimizeLogMenuItem.PerformClick()
-        Assert.That(AppState._mainWindow, [Is].Not.SameAs(first))
-        Assert.That(AppState._mainWindow.Visible, [Is].True)
-        AppState._mainWindow.Close()
+        Assert.That(AppState._logAlert, [Is].Not.SameAs(first))
+        Assert.That(AppState._logAlert.Visible, [Is].True)
+        AppState._logAlert.Close()
         main.Close()
     End Sub
 

@@ -38,7 +38,7 @@ Class LogAlert
         Me.Refresh()
     End Sub
 
-    Sub FrmLiveSystemUsage_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) _
+    Sub LogAlert_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) _
     Handles Me.FormClosed
 
         Dispose()

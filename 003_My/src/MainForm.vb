@@ -95,8 +95,8 @@ Partial Class MainForm
     End Sub
 
     Private Sub LiveOptimizeLogMenuItem_Click(sender As Object, e As EventArgs) Handles LiveOptimizeLogMenuItem.Click
-        If _mainWindow Is Nothing OrElse _mainWindow.IsDisposed Then _mainWindow = New LogAlert()
-        _mainWindow.Show()
+        If _logAlert Is Nothing OrElse _logAlert.IsDisposed Then _logAlert = New LogAlert()
+        _logAlert.Show()
     End Sub
 
     Private Sub GameBoosterMenuItem_Click(sender As Object, e As EventArgs) Handles GameBoosterMenuItem.Click

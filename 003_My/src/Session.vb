@@ -16,13 +16,13 @@ Friend Module AppState
 #Region "Base"
 
     Friend _isRegistered As Boolean
-    Friend _currentSession As xYT4hJMr2ZGAvk9uYGFPughYy_LcgeFrsIa6tIRJgkzADtqFa6QPbwtgNYfQm2aXN9ercC_H6KWDoQFKkTZa7aU
+    Friend _currentSession As Session
     Friend _statusMessage As String
     ''' <summary>
     ''' ReadOnly fixes only the list reference; items can still be added and removed.
     ''' </summary>
     Friend ReadOnly _pendingMessages As List(Of String) = New List(Of String)
-    Friend _mainWindow As LogAlert
+    Friend _logAlert As LogAlert
     Friend _upgradeForm As FrmUpgrade
     Friend _licenseInfo As LicensingHelper.LicenseInfo
     Friend _dataFolder As String
@@ -96,6 +96,6 @@ End Class
 
 #End Region
 
-' The type of AppState._currentSession; its name is kept as the file gives it, and it holds no members.
-Friend Class xYT4hJMr2ZGAvk9uYGFPughYy_LcgeFrsIa6tIRJgkzADtqFa6QPbwtgNYfQm2aXN9ercC_H6KWDoQFKkTZa7aU
+' The type of AppState._currentSession; it holds no members.
+Friend Class Session
 End Class

@@ -1,3 +1,0 @@
-Partial Class HardwareMonitor
-
-End Class
