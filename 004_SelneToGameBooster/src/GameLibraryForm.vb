@@ -30,7 +30,7 @@ Partial Class GameLibraryForm
     ''' </summary>
     Private Shared Event Checkit As SenderEventHandler
 
-    Private Shared ReadOnly GameEndPointRegex As Char() = {"*"c, "?"c}
+    Private Shared ReadOnly WildcardChars As Char() = {"*"c, "?"c}
 
 #End Region
 

@@ -21,11 +21,11 @@ Partial Class TweaksForm
     ''' These fields are ReadOnly, so only a constructor or initializer of this class can assign
     ''' them; later code can change array elements but cannot replace the arrays.
     ''' </summary>
-    Private ReadOnly _edition As EditionType 'Fields
+    Private ReadOnly _edition As EditionType
     Private ReadOnly _tweaks As TweakItem()
     Private ReadOnly _selectedTweaks As TweakItem()
     Private ReadOnly _isLoaded As Boolean
-    Private Const DefaultItemHeight As Integer = 36 'Constants
+    Private Const DefaultItemHeight As Integer = 36
 #Region "Classes|Structure|Enums|Interfaces"
     Partial Private Class TweakItem
         Implements ICloneable
@@ -103,7 +103,7 @@ Partial Class TweaksForm
         ''' new TweakItem until it is set.
         ''' </summary>
         Public Enum TweakCompatibility
-            Compatible 'Enums 
+            Compatible
             IncompatibleOS
             IncompatibleWithSSD
             IncompatibleWithHDD
@@ -131,7 +131,7 @@ Partial Class TweaksForm
     ''' All fields are ReadOnly, so a record's contents are fixed once it is built; copying the
     ''' structure copies the Key reference, not the registry key itself.
     ''' </summary>
-    Private Structure RegistryEntry 'Structures
+    Private Structure RegistryEntry
         Public ReadOnly Key As RegistryKey, Path, ValueName As String
         Public ReadOnly Value, DefaultValue As Object
         Public ReadOnly ValueKind As RegistryValueKind

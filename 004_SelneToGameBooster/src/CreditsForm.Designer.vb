@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
-Partial Class MainForm2
+Partial Class CreditsForm
     Inherits SelneTo.FlatUI.FlatForm
 
     'Required by the Windows Form Designer

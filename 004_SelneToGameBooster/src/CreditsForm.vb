@@ -1,0 +1,3 @@
+Partial Class CreditsForm
+
+End Class

@@ -1,3 +1,0 @@
-Partial Class MainForm2
-
-End Class
